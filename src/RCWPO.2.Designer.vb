@@ -1,0 +1,4 @@
+Partial Class RCWPO
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
