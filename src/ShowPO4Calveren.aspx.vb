@@ -3,6 +3,12 @@ Partial Public Class ShowPO4Calveren
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
+            Dim po As New DradaVio
+            po.StoreCode = Request.QueryString("StoreCode")
+            po.TransactionDate = Date.ParseExact(Request.QueryString("TransactionDate"), "yyyy-MM-dd", CultureInfo.InvariantCulture)
+            po.TransactionNumber = Request.QueryString("TransactionNumber")
+            po.IsPending = Request.QueryString("IsPending")
+            rptViewer.Report = po.CreatePrint()
         Catch ex As Exception
             ' On failure, hide the report controls so only the error shows.
             ReportToolbar1.Visible = False
