@@ -44,13 +44,13 @@ Namespace DevExpress.XtraReports.Web
         End Sub
 
         Private Shared Sub WriteControls(ByVal writer As HtmlTextWriter, ByVal controls As IEnumerable(Of XRControl), ByVal row As DataRow)
-            For Each control As XRControl In controls
+            For Each control As XRControl In controls.OrderBy(Function(c) c.Location.Y).ThenBy(Function(c) c.Location.X)
                 If TypeOf control Is XRTable Then
                     writer.RenderBeginTag(HtmlTextWriterTag.Table)
                     For Each tableRow As XRTableRow In CType(control, XRTable).Rows
                         writer.RenderBeginTag(HtmlTextWriterTag.Tr)
                         For Each cell As XRTableCell In tableRow.Cells
-                            WriteBlock(writer, HtmlTextWriterTag.Td, cell.Name, cell.ForeColor, TextOf(cell, row), False)
+                            WriteBlock(writer, HtmlTextWriterTag.Td, cell.Name, cell.ForeColor, If(cell.Controls.Count = 0, TextOf(cell, row), ""), False)
                             WriteControls(writer, cell.Controls, row)
                             writer.RenderEndTag()
                         Next
