@@ -199,7 +199,7 @@ INSERT INTO Store (StoreCode, StoreName, StoreBrandName, Address1, Address2, Add
     LandLine, TINNumber, CSTNumber, DLNumber, CurrencyCode, Precision) VALUES
     (1, 'Kochi', 'Sylezo Pharmacy', '12 Marine Drive', 'Ernakulam', 'Kerala', 1, '682031',
      '0484-2351234', '32070123456', 'CST-4471', 'KL-EKM-20B-1234', 0, 2),
-    (2, 'Chennai', 'Sylezo Medicals', '45 Anna Salai', 'Teynampet', 'Tamil Nadu', 2, '600018',
+    (2, 'Chennai', 'Sylezo Medicals', '45 Anna Salai', '', 'Tamil Nadu', 2, '600018',
      '', '33190654321', '', '', 2, 3);
 INSERT INTO StoreOption VALUES (1, 118, 2, '1'), (1, 119, 2, 'Cancelled');
 

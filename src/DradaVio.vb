@@ -244,9 +244,7 @@ Public Class DradaVio
             objReport.CellStoreBrandName.Text = StoreDetailsNode.Attributes.GetNamedItem("StoreBrandName").Value
             objReport.lblsName.Text = StoreDetailsNode.Attributes.GetNamedItem("StoreBrandName").Value
             If StoreDetailsNode.Attributes.GetNamedItem("Address1").Value <> "" Then
-                If StoreDetailsNode.Attributes.GetNamedItem("Address2").Value <> "" Then
-                    objReport.CellAddress1.Text = StoreDetailsNode.Attributes.GetNamedItem("Address1").Value
-                End If
+                objReport.CellAddress1.Text = StoreDetailsNode.Attributes.GetNamedItem("Address1").Value
             Else
                 objReport.CellAddress1.Text = ""
             End If

@@ -1061,7 +1061,7 @@ Partial Public Class RCWPO
         '
         Me.XrPageInfo1.BorderColor = System.Drawing.SystemColors.AppWorkspace
         Me.XrPageInfo1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.XrPageInfo1.Format = "Page {0} / {0}"
+        Me.XrPageInfo1.Format = "Page {0} / {1}"
         Me.XrPageInfo1.Location = New System.Drawing.Point(0, 0)
         Me.XrPageInfo1.Name = "XrPageInfo1"
         Me.XrPageInfo1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)

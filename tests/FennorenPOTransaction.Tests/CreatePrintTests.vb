@@ -61,6 +61,8 @@ Public Class CreatePrintTests
         Assert.Equal(Color.Red, report.txtcancelledreason.ForeColor)
         Assert.Equal(Color.Red, report.txtusercancelled.ForeColor)
         Assert.Equal("CANCELLED", report.Watermark.Text)
+        ' This store has no second address line; its first line is still printed.
+        Assert.Equal("45 Anna Salai", report.CellAddress1.Text)
         ' This store prints three decimals and its own currency.
         Assert.Equal("3833.025", report.cellTotAmt.Text)
         Assert.Equal("Amount In Words: Dinars Three Thousand Eight Hundred Thirty Three and Three Paise Only", report.lblAmtInWords.Text)
