@@ -11,13 +11,19 @@ if ! dpkg -s $packages >/dev/null 2>&1; then
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y $packages
 fi
-pg_ctlcluster 15 main start 2>/dev/null || pg_ctlcluster 15 main status >/dev/null
+# A server that ended without shutting down leaves its socket's lock file, which can stop the start.
+if ! pg_ctlcluster 15 main status >/dev/null 2>&1; then
+    rm -f /var/run/postgresql/.s.PGSQL.5432.lock
+    pg_ctlcluster 15 main start
+fi
 bash db/load.sh
 dotnet build tests/FennorenPOTransaction.Tests
 
 # Apache's workers run as www-data, so the site is served from a copy that they can read.
-apache2 -f "$PWD/host/shopaid.conf" -k stop >/dev/null 2>&1 && sleep 2 || true
+# The server is stopped by its command line: its pid file may be left from a server that is gone.
+pkill -f host/shopaid.conf && sleep 2 || true
 pkill -f mod_mono_server_shopaid || true
+rm -f /run/shopaid-httpd.pid
 rm -rf /srv/shopaid
 mkdir -p /srv/shopaid
 cp -r src/ShowPO4Calveren.aspx src/Web.config src/bin src/logo /srv/shopaid/
