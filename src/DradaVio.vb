@@ -138,7 +138,6 @@ Public Class DradaVio
         Dim Precision As String
         Dim strSuppXML As String
         Dim SuppNode As XmlNode
-        Dim XMLStringReader As StringReader
         Dim objSupplier As XmlDocument
         Dim objCurrency As Data4Sql.Currency
 
@@ -150,13 +149,12 @@ Public Class DradaVio
         Dim _ProductsDetailXMLStringReader As StringReader
         Dim _LogicalFileHeader As StringBuilder
 
-        Dim _popup As String = String.Empty
-        Dim _watermark As String
+        Dim _watermarkText As String = String.Empty
+        Dim _bindingFormat As String
 
         Try
 
             Dim objReport As New RCWPO
-            Dim path As String
 
 
             ' The connection is held in a field so the Finally block can close it whether the
@@ -185,7 +183,7 @@ Public Class DradaVio
             StoreDetailsNode = StoreDetailsXMLDocument.SelectSingleNode("//StoreDetails/Store")
             Precision = GetPrecision4FormatFnc(CType(StoreDetailsNode.Attributes.GetNamedItem("Precision").Value, Integer))
 
-            _watermark = GetStorePrecision4Reports(StoreDetailsNode.Attributes.GetNamedItem("Precision").Value)
+            _bindingFormat = GetStorePrecision4Reports(StoreDetailsNode.Attributes.GetNamedItem("Precision").Value)
 
             ' These keys are what the header and detail lookups read. The table is new on each
             ' call, so Add cannot hit a duplicate key.
@@ -339,10 +337,10 @@ Public Class DradaVio
             End If
 
             ' MMM gives a month abbreviation in the current culture.
-            Dim da1 As String = m_TransDate.ToString("dd-MMM-yyyy")
+            Dim _poDate As String = m_TransDate.ToString("dd-MMM-yyyy")
 
             objReport.CellPONo.Text = CType(m_TransNumber, String)
-            objReport.CellPodate.Text = da1
+            objReport.CellPodate.Text = _poDate
 
             objReport.cellDeliverMode.Text = _ProductsHeaderDS.Tables(0).Rows(0).Item("DeliveryMode")
             objReport.CellRemarks.Text = _ProductsHeaderDS.Tables(0).Rows(0).Item("Remarks")
@@ -365,8 +363,8 @@ Public Class DradaVio
             objReport.cellAltCode.DataBindings.Add("Text", _ProductsDetailDS, "Products.AlternateProductCodes")
             objReport.cellUnit.DataBindings.Add("Text", _ProductsDetailDS, "Products.PurchaseUnit")
             objReport.cellQty.DataBindings.Add("Text", _ProductsDetailDS, "Products.StockOrdered")
-            ' _watermark is the format string for both the rate and amount bindings.
-            objReport.cellRate.DataBindings.Add("Text", _ProductsDetailDS, "Products.PurchasePrice", _watermark)
+            ' _bindingFormat is the format string for both the rate and amount bindings.
+            objReport.cellRate.DataBindings.Add("Text", _ProductsDetailDS, "Products.PurchasePrice", _bindingFormat)
             objReport.lblTotItems.Text = _ProductsDetailDS.Tables(0).Rows.Count()
             ' Each caption width matches its cell width so the column headers line up with the
             ' rows. Together these three columns take 238 + 40 + 64 = 342 units.
@@ -381,7 +379,7 @@ Public Class DradaVio
             objReport.lblQuantity.Text = _ProductsHeaderDS.Tables(0).Rows(0).Item("TotalQty")
 
             objReport.cellTax.DataBindings.Add("Text", _ProductsDetailDS, "Products.TaxDescription")
-            objReport.cellAmt.DataBindings.Add("Text", _ProductsDetailDS, "Products.NetAmount", _watermark)
+            objReport.cellAmt.DataBindings.Add("Text", _ProductsDetailDS, "Products.NetAmount", _bindingFormat)
             ' Val reads the leading number and gives 0 for empty or non-numeric text. For example,
             ' if Precision were "0.00", "1234.5" would print as "1234.50".
             objReport.CellsubTot.Text = Format(Val(_ProductsHeaderDS.Tables(0).Rows(0).Item("SubTotal")), Precision)
@@ -390,14 +388,14 @@ Public Class DradaVio
             objReport.cellTotAmt.Text = Format(Val(_ProductsHeaderDS.Tables(0).Rows(0).Item("TotalAmount")), Precision)
             objReport.lblPreparedBy.Text = _ProductsHeaderDS.Tables(0).Rows(0).Item("UserName")
             objReport.lblCheckedBy.Text = _ProductsHeaderDS.Tables(0).Rows(0).Item("ApprovedBY")
-            Dim _strnoofuints As String
+            Dim _strTotalAmount As String
             ' The words are built from the raw TotalAmount text, not from the formatted total
             ' shown above.
-            _strnoofuints = _ProductsHeaderDS.Tables(0).Rows(0).Item("TotalAmount").ToString()
+            _strTotalAmount = _ProductsHeaderDS.Tables(0).Rows(0).Item("TotalAmount").ToString()
 
             ' The helper's "Rupees" is replaced by the store currency description. Replace is
             ' case-sensitive and changes every occurrence.
-            objReport.lblAmtInWords.Text = "Amount In Words: " & Helper.AmountInWords(_strnoofuints).Replace("Rupees", objCurrency.CurrencyDescription)
+            objReport.lblAmtInWords.Text = "Amount In Words: " & Helper.AmountInWords(_strTotalAmount).Replace("Rupees", objCurrency.CurrencyDescription)
 
             ' Only 1 (Cash) and 2 (Credit) print a mode; -1 and every other value leave it blank.
             If SuppNode.Attributes.GetNamedItem("PDPaymentMode").Value = 1 Then
@@ -420,9 +418,9 @@ Public Class DradaVio
                 ' Option 118 turns the cancellation watermark on and option 119 supplies its text.
                 ' Blank text means no watermark, even when the option is on.
                 If GetOptionValue(1, 118, m_StoreCode, Con, Nothing) = 1 Then
-                    _popup = GetOptionValue(1, 119, m_StoreCode, Con, Nothing)
-                    If _popup <> "" Then
-                        objReport.Watermark.Text = _popup.ToUpper
+                    _watermarkText = GetOptionValue(1, 119, m_StoreCode, Con, Nothing)
+                    If _watermarkText <> "" Then
+                        objReport.Watermark.Text = _watermarkText.ToUpper
                         objReport.Watermark.TextDirection = DevExpress.XtraPrinting.Drawing.DirectionMode.ForwardDiagonal
                         ' ShowBehind draws the watermark under the report content, so it does not
                         ' hide the order lines.
