@@ -1,4 +1,0 @@
-Partial Class RCWPO
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
